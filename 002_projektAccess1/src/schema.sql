@@ -1,3 +1,4 @@
+-- Schema of Shkolla.db, the SQLite file that stands in for the Access file here (README.md).
 CREATE TABLE IF NOT EXISTS nxenesit (
     Kodi INT PRIMARY KEY,
     Emri VARCHAR(50),
