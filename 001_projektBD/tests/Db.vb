@@ -42,4 +42,3 @@ Module Db
         End Using
     End Function
 End Module
-
