@@ -58,10 +58,6 @@ Namespace ShkollaDataSetTableAdapters
             End Using
         End Function
 
-        Public Function Update(dataTable As ShkollaDataSet.nxenesitDataTable) As Integer
-            Return Update(dataTable.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent Or DataViewRowState.Deleted))
-        End Function
-
         Friend Function Update(rows As DataRow()) As Integer
             Using adapter = NewAdapter(), connection = adapter.SelectCommand.Connection
                 Return adapter.Update(rows)
